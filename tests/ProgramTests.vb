@@ -24,7 +24,7 @@ Public Class ProgramTests
             timer.Start()
             GetType(Form2).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
         End Using
-        If failure IsNot Nothing Then Throw failure
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     Private Shared Function Menu() As Form
@@ -39,6 +39,22 @@ Public Class ProgramTests
                        Assert.Equal("Menu Item (Choose 1)", Menu().Controls("Label1").Text)
                        Assert.Equal(8, Menu().Controls.OfType(Of Button)().Count())
                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAMenuItemHidesTheMenuUntilForm2Closes()
+        Dim steps As New List(Of Action)
+        For Each name In {"Button1", "Button2", "Button3"}
+            steps.Add(Sub() Menu().BeginInvoke(New MethodInvoker(AddressOf CType(Menu().Controls(name), Button).PerformClick)))
+            steps.Add(Sub()
+                          Dim dialog = Application.OpenForms.OfType(Of Form2)().Single()
+                          Assert.True(dialog.Visible, name)
+                          Assert.False(Menu().Visible, name)
+                          dialog.Close()
+                      End Sub)
+            steps.Add(Sub() Assert.True(Menu().Visible, name))
+        Next
+        RunProgram(steps.ToArray())
     End Sub
 
 End Class
